@@ -1,0 +1,3 @@
+Public Class ListaTicketsD
+
+End Class
