@@ -1,0 +1,2 @@
+Public NotInheritable Class SplashScreen1
+End Class
