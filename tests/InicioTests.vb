@@ -1,0 +1,52 @@
+Imports SyvoLia
+
+Public Class InicioTests
+    Private Function Entrar(usuario As String, clave As String) As List(Of String)
+        Forms.login.Show()
+        Forms.login.txtUsuario.Text = usuario
+        Forms.login.txtPassword.Text = clave
+        Return Mensajes(Sub() Clic(Forms.login.Entrar))
+    End Function
+
+    <Fact>
+    Public Sub UnParValidoAbrePrincipalConElUsuarioYSuPerfil()
+        Ejecutar(Sub()
+                     Assert.Empty(Entrar("admin", "admin123"))
+                     Assert.Equal("2", Forms.login.idUsuario)
+                     Assert.Equal(1, Forms.login.perfil_id)
+                     Assert.Equal("2", Forms.Principal.user)
+                     Assert.True(Forms.Principal.Visible)
+                     Assert.False(Forms.login.Visible)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnParErradoOUnCampoVacioSeRechazan()
+        Ejecutar(Sub()
+                     Assert.Equal({"Usuario o contraseña incorrectos"}, Entrar("admin", "otra"))
+                     Assert.Equal({"Usuario o contraseña incorrectos"}, Entrar("cerrada", "taq123"))
+                     Assert.Equal({"Ingrese usuario y contraseña"}, Entrar("admin", ""))
+                     Assert.Null(Forms.login.idUsuario)
+                     Assert.True(Forms.login.Visible)
+                     Assert.Equal(0, Application.OpenForms.OfType(Of Principal)().Count())
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrincipalMuestraLasPantallasYAlCerrarTerminaElPrograma()
+        Ejecutar(Sub()
+                     Entrar("admin", "admin123")
+                     Dim principal = Forms.Principal
+                     Assert.Same(Forms.Dashboard, principal.contenido.Controls.Cast(Of Control)().Single())
+                     Clic(principal.BunifuFlatButton2)
+                     Assert.Same(Forms.Resumen, principal.contenido.Controls.Cast(Of Control)().Single())
+                     Dim dialogos As New List(Of String)
+                     Mensajes(Sub() Clic(principal.BunifuFlatButton3), alAbrir:=Sub(f) dialogos.Add(f.Name))
+                     Mensajes(Sub() Clic(principal.BunifuFlatButton4), alAbrir:=Sub(f) dialogos.Add(f.Name))
+                     Assert.Equal({"TicketsAnulados", "TicketsPagados"}, dialogos)
+                     Dim inicio = Forms.login
+                     Clic(principal.BunifuImageButton2)
+                     Assert.True(inicio.IsDisposed)
+                 End Sub)
+    End Sub
+End Class

@@ -1,0 +1,91 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test's steps on one UI thread, where the program's default forms live, against the
+''' replacement server loaded afresh; answers the message boxes and dialogs that a step opens.
+''' </summary>
+Friend Module Pantallas
+    Private ancla As Form
+
+    Public ReadOnly Property Forms As Global.SyvoLia.My.MyProject.MyForms
+        Get
+            Return Global.SyvoLia.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Closes every form the last test left, reloads the server's data and runs the steps.
+    ''' </summary>
+    Public Sub Ejecutar(pasos As Action)
+        If ancla Is Nothing Then
+            ' The runner does not read SyvoLia.exe.config: this is the connection limit it sets.
+            Net.ServicePointManager.DefaultConnectionLimit = 1000
+            Dim listo As New ManualResetEvent(False)
+            Dim hilo As New Thread(Sub()
+                                       ancla = New Form With {.ShowInTaskbar = False}
+                                       Dim h = ancla.Handle
+                                       listo.Set()
+                                       Application.Run()
+                                   End Sub)
+            hilo.SetApartmentState(ApartmentState.STA)
+            hilo.IsBackground = True
+            hilo.Start()
+            listo.WaitOne()
+        End If
+        ApiServer.Servidor.Iniciar(CInt(Global.SyvoLia.My.MySettings.Default.servidor.Split(":"c).Last()))
+        Dim fallo As Exception = Nothing
+        ancla.Invoke(Sub()
+                         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot ancla).ToList()
+                             f.Dispose()
+                         Next
+                         Try
+                             pasos()
+                         Catch ex As Exception
+                             fallo = ex
+                         End Try
+                     End Sub)
+        If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
+    End Sub
+
+    ''' <summary>
+    ''' Runs a step while a timer answers each modal message box or dialog it opens: it records
+    ''' the text, lets alAbrir look at a dialog of the program, and closes it with respuesta.
+    ''' </summary>
+    Public Function Mensajes(paso As Action, Optional respuesta As DialogResult = DialogResult.OK,
+                             Optional alAbrir As Action(Of Form) = Nothing) As List(Of String)
+        Dim vistos As New List(Of String)
+        Dim atendidos As New HashSet(Of Form)
+        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler reloj.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.Modal AndAlso f.Visible AndAlso atendidos.Add(f) Then
+                                           Dim texto = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                           If texto Is Nothing Then
+                                               vistos.Add(f.Name)
+                                               If alAbrir IsNot Nothing Then alAbrir(f)
+                                           Else
+                                               vistos.Add(CStr(texto.GetValue(f)))
+                                           End If
+                                           f.DialogResult = respuesta
+                                       End If
+                                   Next
+                               End Sub
+        reloj.Start()
+        Try
+            paso()
+        Finally
+            reloj.Dispose()
+        End Try
+        Return vistos
+    End Function
+
+    ''' <summary>
+    ''' Clicks a control as the user would: its Click event runs the form's handler.
+    ''' </summary>
+    Public Sub Clic(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+End Module
