@@ -17,7 +17,8 @@ Friend Module Pantallas
     End Property
 
     ''' <summary>
-    ''' Closes every form the last test left, reloads the server's data and runs the steps.
+    ''' Reloads the server's data, runs the steps, then disposes every form they opened, so that
+    ''' the next test starts from new default instances.
     ''' </summary>
     Public Sub Ejecutar(pasos As Action)
         If ancla Is Nothing Then
@@ -38,16 +39,26 @@ Friend Module Pantallas
         ApiServer.Servidor.Iniciar(CInt(Global.SyvoLia.My.MySettings.Default.servidor.Split(":"c).Last()))
         Dim fallo As Exception = Nothing
         ancla.Invoke(Sub()
-                         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot ancla).ToList()
-                             f.Dispose()
-                         Next
                          Try
                              pasos()
                          Catch ex As Exception
                              fallo = ex
+                         Finally
+                             Cerrar()
                          End Try
                      End Sub)
         If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
+    End Sub
+
+    Private Sub Cerrar()
+        For Each campo In GetType(Global.SyvoLia.My.MyProject.MyForms).GetFields()
+            Dim pantalla = TryCast(campo.GetValue(Forms), Form)
+            If pantalla IsNot Nothing Then pantalla.Dispose()
+            campo.SetValue(Forms, Nothing)
+        Next
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot ancla).ToList()
+            f.Dispose()
+        Next
     End Sub
 
     ''' <summary>
