@@ -28,7 +28,7 @@ Public Class Dashboard
     End Sub
 
     Dim act As Boolean = False
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         seg = seg + 1
         ' Today's figures reload only on every fifth tick, not on every tick.
         If seg = 5 Then

@@ -1,13 +1,6 @@
 Imports SyvoLia
 
 Public Class InicioTests
-    Private Function Entrar(usuario As String, clave As String) As List(Of String)
-        Forms.login.Show()
-        Forms.login.txtUsuario.Text = usuario
-        Forms.login.txtPassword.Text = clave
-        Return Mensajes(Sub() Clic(Forms.login.Entrar))
-    End Function
-
     <Fact>
     Public Sub UnParValidoAbrePrincipalConElUsuarioYSuPerfil()
         Ejecutar(Sub()

@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports System.Reflection
 Imports System.Threading
 
@@ -26,6 +27,7 @@ Friend Module Pantallas
             Net.ServicePointManager.DefaultConnectionLimit = 1000
             Dim listo As New ManualResetEvent(False)
             Dim hilo As New Thread(Sub()
+                                       Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
                                        ancla = New Form With {.ShowInTaskbar = False}
                                        Dim h = ancla.Handle
                                        listo.Set()
@@ -62,21 +64,29 @@ Friend Module Pantallas
     End Sub
 
     ''' <summary>
-    ''' Runs a step while a timer answers each modal message box or dialog it opens: it records
-    ''' the text, lets alAbrir look at a dialog of the program, and closes it with respuesta.
+    ''' Runs a step while a timer answers each modal message box or dialog that it opens: it records
+    ''' the text, lets alAbrir work in a dialog of the program (its failure is thrown once the step
+    ''' is over), and closes it with respuesta.
     ''' </summary>
     Public Function Mensajes(paso As Action, Optional respuesta As DialogResult = DialogResult.OK,
                              Optional alAbrir As Action(Of Form) = Nothing) As List(Of String)
         Dim vistos As New List(Of String)
-        Dim atendidos As New HashSet(Of Form)
+        Dim atendidos As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal))
+        Dim fallo As Exception = Nothing
         Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler reloj.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                                        If f.Modal AndAlso f.Visible AndAlso atendidos.Add(f) Then
                                            Dim texto = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                            If texto Is Nothing Then
-                                               vistos.Add(f.Name)
-                                               If alAbrir IsNot Nothing Then alAbrir(f)
+                                                   vistos.Add(f.Name)
+                                               reloj.Stop()
+                                               Try
+                                                   If alAbrir IsNot Nothing Then alAbrir(f)
+                                               Catch ex As Exception
+                                                   If fallo Is Nothing Then fallo = ex
+                                               End Try
+                                               reloj.Start()
                                            Else
                                                vistos.Add(CStr(texto.GetValue(f)))
                                            End If
@@ -90,7 +100,45 @@ Friend Module Pantallas
         Finally
             reloj.Dispose()
         End Try
+        If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
         Return vistos
+    End Function
+
+    ''' <summary>
+    ''' Logs in through the login form as the user would.
+    ''' </summary>
+    Public Function Entrar(usuario As String, clave As String) As List(Of String)
+        Forms.login.Show()
+        Forms.login.txtUsuario.Text = usuario
+        Forms.login.txtPassword.Text = clave
+        Return Mensajes(Sub() Clic(Forms.login.Entrar))
+    End Function
+
+    ''' <summary>
+    ''' Lets the UI thread run its timers and messages for a while.
+    ''' </summary>
+    Public Sub Durante(milisegundos As Integer)
+        Dim fin = Date.Now.AddMilliseconds(milisegundos)
+        While Date.Now < fin
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' Double-clicks a row of a grid as the user would.
+    ''' </summary>
+    Public Sub DobleClic(grid As DataGridView, fila As Integer)
+        grid.CurrentCell = grid.Rows(fila).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Dim metodo = GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        metodo.Invoke(grid, {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, fila)})
+    End Sub
+
+    ''' <summary>
+    ''' The texts a grid shows in each row.
+    ''' </summary>
+    Public Function Filas(grid As DataGridView) As List(Of String())
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.FormattedValue)).ToArray()).ToList()
     End Function
 
     ''' <summary>

@@ -71,8 +71,169 @@ Public Module Servidor
                 Dim usuario = Tabla("users").FirstOrDefault(Function(u) u("name").ToString() = p(2) AndAlso u("password").ToString() = p(3) AndAlso CInt(u("estatus")) = 1)
                 If usuario Is Nothing Then Return ""
                 Return Campos(usuario, "id", "name", "perfil_id").ToString()
+            Case "loterias/getActivas"
+                Return Lista(Tabla("loterias").Where(Function(l) CInt(l("estatus")) = 1), "id", "nombre")
+            Case "loterias/getActivasByUser"
+                Return Lista(LoteriasDe(CInt(p(2))).Where(Function(l) CInt(l("estatus")) = 1), "id", "nombre")
+            Case "sorteos/getActivos"
+                Dim loteria = CInt(p(2))
+                Return Lista(Tabla("sorteos").Where(Function(x) CInt(x("estatus")) = 1 AndAlso (loteria = 0 OrElse CInt(x("loterias_id")) = loteria)), "id", "mostrar")
+            Case "tickets/detalleTicket"
+                Dim ticket = Fila("tickets", CInt(p(2)))
+                If ticket Is Nothing Then Return ""
+                Dim filas As New JArray
+                For Each d In Tabla("detalle_tickets").Where(Function(x) CInt(x("tickets_id")) = CInt(ticket("id")))
+                    Dim animal = Fila("animalitos", CInt(d("animalitos_id")))
+                    filas.Add(New JObject From {{"loteria", Fila("loterias", CInt(d("loterias_id")))("nombre")},
+                        {"nAnimalito", If(animal Is Nothing, New JValue(""), animal("numero"))}, {"numeros", d("numeros")},
+                        {"animalito", If(animal Is Nothing, New JValue(""), animal("nombre"))}, {"mostrar", Fila("sorteos", CInt(d("sorteos_id")))("mostrar")},
+                        {"monto", d("monto")}, {"tasa", ticket("tasa")}, {"estatusDetalle", d("estatus")}})
+                Next
+                Return filas.ToString()
+            Case "reportes/cuadreCajaGeneral"
+                Return Cuadre(Lineas(CInt(p(4)), p(2), p(3)).GroupBy(Function(l) l.Taquilla("name").ToString()), "user")
+            Case "reportes/cuadreCajaUser"
+                Return Cuadre(Lineas(CInt(p(4)), p(2), p(3)).GroupBy(Function(l) Fila("loterias", CInt(l.Detalle("loterias_id")))("nombre").ToString()), "loteria")
+            Case "reportes/totalTicketsGeneral", "reportes/totalTickets"
+                Dim tickets = Lineas(CInt(p(4)), p(2), p(3)).Select(Function(l) l.Ticket).Distinct().ToList()
+                Dim cuenta = Function(estatus As Integer()) tickets.Where(Function(t) estatus.Contains(CInt(t("estatus")))).Count()
+                Return New JArray(New JObject From {{"totalTickets", tickets.Count}, {"totalAnulados", cuenta({0})}, {"totalGanadores", cuenta({2, 3})},
+                    {"totalPagados", cuenta({3})}, {"totalPendientes", cuenta({2})}, {"totalTicketsD", tickets.Where(Function(t) CInt(t("dolar")) = 1).Count()}}).ToString()
+            Case "reportes/ticketsAnuladosGeneral"
+                Return ListaTickets(p, 0, False)
+            Case "reportes/ticketsPagadosGeneral"
+                Return ListaTickets(p, 3, True)
         End Select
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' One line of a ticket sold by a booth, with the prize it won: its amount times the booth's
+    ''' prize multiplier for that lottery, when the line won (2) or was paid (3) on a ticket that
+    ''' was not voided.
+    ''' </summary>
+    Private Class Linea
+        Public ReadOnly Ticket, Detalle, Taquilla As JToken
+        Public ReadOnly Premio As Decimal
+        Public Sub New(ticket As JToken, detalle As JToken, taquilla As JToken)
+            Me.Ticket = ticket
+            Me.Detalle = detalle
+            Me.Taquilla = taquilla
+            If Not Anulada AndAlso {2, 3}.Contains(CInt(detalle("estatus"))) Then
+                Dim premio = Tabla("premios").FirstOrDefault(Function(x) CInt(x("users_id")) = CInt(taquilla("id")) AndAlso CInt(x("loterias_id")) = CInt(detalle("loterias_id")))
+                If premio IsNot Nothing Then Me.Premio = Monto * CDec(premio("monto"))
+            End If
+        End Sub
+        Public ReadOnly Property Monto As Decimal
+            Get
+                Return CDec(Detalle("monto"))
+            End Get
+        End Property
+        Public ReadOnly Property Anulada As Boolean
+            Get
+                Return CInt(Ticket("estatus")) = 0
+            End Get
+        End Property
+        ''' <summary>The booth's commission on this line: none on a voided ticket.</summary>
+        Public ReadOnly Property Comision As Decimal
+            Get
+                Dim parametros = Tabla("parametros").FirstOrDefault(Function(x) CInt(x("users_id")) = CInt(Taquilla("id")))
+                If Anulada OrElse parametros Is Nothing Then Return 0
+                Return Monto * CDec(parametros("comision")) / 100
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' The lines of every ticket that the booths of a user sold between two dates (yyyy-MM-dd).
+    ''' </summary>
+    Private Function Lineas(usuario As Integer, desde As String, hasta As String) As List(Of Linea)
+        Dim res As New List(Of Linea)
+        For Each taquilla In Taquillas(usuario)
+            For Each t In Tabla("tickets").Where(Function(x) CInt(x("users_id")) = CInt(taquilla("id")) AndAlso
+                                                     String.CompareOrdinal(x("fecha").ToString(), desde) >= 0 AndAlso String.CompareOrdinal(x("fecha").ToString(), hasta) <= 0)
+                res.AddRange(Tabla("detalle_tickets").Where(Function(x) CInt(x("tickets_id")) = CInt(t("id"))).Select(Function(d) New Linea(t, d, taquilla)))
+            Next
+        Next
+        Return res
+    End Function
+
+    ''' <summary>
+    ''' The booths (profile 2) of a user: itself when it is one, and every one below it.
+    ''' </summary>
+    Private Function Taquillas(usuario As Integer) As List(Of JToken)
+        Dim res As New List(Of JToken)
+        For Each u In Tabla("users")
+            If CInt(u("id")) = usuario AndAlso CInt(u("perfil_id")) = 2 Then res.Add(u)
+            If CInt(u("users_id")) = usuario AndAlso CInt(u("id")) <> usuario Then res.AddRange(Taquillas(CInt(u("id"))))
+        Next
+        Return res
+    End Function
+
+    ''' <summary>
+    ''' The cash summary of each group of lines: sales (voided tickets included), the voided part,
+    ''' prizes, prizes still owed and commission, in bolívares and in dollars at each ticket's rate.
+    ''' </summary>
+    Private Function Cuadre(grupos As IEnumerable(Of IGrouping(Of String, Linea)), clave As String) As String
+        Dim filas As New JArray
+        For Each g In grupos
+            Dim fila As New JObject From {{clave, g.Key}}
+            Sumar(fila, "venta", g, Function(l) l.Monto)
+            Sumar(fila, "anulado", g.Where(Function(l) l.Anulada), Function(l) l.Monto)
+            Sumar(fila, "premio", g, Function(l) l.Premio)
+            Sumar(fila, "pendiente", g.Where(Function(l) CInt(l.Detalle("estatus")) = 2), Function(l) l.Premio)
+            Sumar(fila, "comision", g, Function(l) l.Comision)
+            filas.Add(fila)
+        Next
+        Return Respuesta(filas)
+    End Function
+
+    ''' <summary>
+    ''' The tickets of one status sold on a date by the booths of a user, with the amount (and the
+    ''' prize) of their lines in the lottery and draw asked for (0: all).
+    ''' </summary>
+    Private Function ListaTickets(p As String(), estatus As Integer, conPremio As Boolean) As String
+        Dim loteria = CInt(p(2)), sorteo = CInt(p(3))
+        Dim filas As New JArray
+        For Each g In Lineas(CInt(p(5)), p(4), p(4)).Where(Function(l) CInt(l.Ticket("estatus")) = estatus AndAlso
+                                                               (loteria = 0 OrElse CInt(l.Detalle("loterias_id")) = loteria) AndAlso
+                                                               (sorteo = 0 OrElse CInt(l.Detalle("sorteos_id")) = sorteo)).GroupBy(Function(l) l.Ticket)
+            Dim fila As New JObject From {{"id", g.Key("id")}, {"name", g.First().Taquilla("name")}, {"numero", g.Key("numero")}, {"estatus", g.Key("estatus")}}
+            Sumar(fila, "monto", g, Function(l) l.Monto)
+            If conPremio Then Sumar(fila, "total_premio", g, Function(l) l.Premio)
+            filas.Add(fila)
+        Next
+        Return Respuesta(filas)
+    End Function
+
+    ''' <summary>
+    ''' Puts the sum of an amount over the lines under clave, and the same in dollars under clave D.
+    ''' </summary>
+    Private Sub Sumar(fila As JObject, clave As String, lineas As IEnumerable(Of Linea), monto As Func(Of Linea, Decimal))
+        fila(clave) = lineas.Sum(monto)
+        fila(clave & "D") = lineas.Sum(Function(l) monto(l) / CDec(l.Ticket("tasa")))
+    End Sub
+
+    ''' <summary>
+    ''' {msg,data}: the rows with an empty msg, or a message when there are none.
+    ''' </summary>
+    Private Function Respuesta(filas As JArray) As String
+        Return New JObject From {{"msg", If(filas.Count = 0, "No se encontraron resultados", "")}, {"data", filas}}.ToString()
+    End Function
+
+    ''' <summary>
+    ''' The lotteries assigned to a user.
+    ''' </summary>
+    Private Function LoteriasDe(usuario As Integer) As IEnumerable(Of JToken)
+        Return Tabla("users_loterias").Where(Function(x) CInt(x("users_id")) = usuario).Select(Function(x) Fila("loterias", CInt(x("loterias_id"))))
+    End Function
+
+    Private Function Fila(nombre As String, id As Integer) As JToken
+        Return Tabla(nombre).FirstOrDefault(Function(x) CInt(x("id")) = id)
+    End Function
+
+    Private Function Lista(filas As IEnumerable(Of JToken), ParamArray nombres As String()) As String
+        Return New JArray(filas.Select(Function(f) Campos(f, nombres))).ToString()
     End Function
 
     Private Function Tabla(nombre As String) As JArray
