@@ -35,6 +35,10 @@ Public Class Principal
         TicketsPagados.ShowDialog()
     End Sub
 
+    Private Sub BunifuFlatButton5_Click(sender As Object, e As EventArgs) Handles BunifuFlatButton5.Click
+        Configuracion.ShowDialog()
+    End Sub
+
     Private Sub BunifuImageButton6_Click(sender As Object, e As EventArgs) Handles BunifuImageButton6.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub

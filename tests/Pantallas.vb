@@ -1,6 +1,7 @@
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Threading
+Imports SyvoLia
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -130,9 +131,31 @@ Friend Module Pantallas
     ''' </summary>
     Public Sub DobleClic(grid As DataGridView, fila As Integer)
         grid.CurrentCell = grid.Rows(fila).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-        Dim metodo = GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        metodo.Invoke(grid, {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, fila)})
+        EnCelda(grid, "OnCellDoubleClick", grid.CurrentCell.ColumnIndex, fila)
     End Sub
+
+    ''' <summary>
+    ''' Clicks the content of a cell, such as the image of an action column, as the user would.
+    ''' </summary>
+    Public Sub ClicCelda(grid As DataGridView, fila As Integer, columna As Integer)
+        grid.CurrentCell = grid.Rows(fila).Cells(columna)
+        EnCelda(grid, "OnCellContentClick", columna, fila)
+    End Sub
+
+    Private Sub EnCelda(grid As DataGridView, evento As String, columna As Integer, fila As Integer)
+        Dim metodo = GetType(DataGridView).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance)
+        metodo.Invoke(grid, {New DataGridViewCellEventArgs(columna, fila)})
+    End Sub
+
+    ''' <summary>
+    ''' Opens Configuracion from Principal, clicks one of its tiles and works in the dialog it opens.
+    ''' </summary>
+    Public Function EnMosaico(mosaico As Func(Of Configuracion, Control), trabajo As Action(Of Form)) As List(Of String)
+        Dim vistos As List(Of String) = Nothing
+        Mensajes(Sub() Clic(Forms.Principal.BunifuFlatButton5),
+                 alAbrir:=Sub(c) vistos = Mensajes(Sub() Clic(mosaico(DirectCast(c, Configuracion))), alAbrir:=trabajo))
+        Return vistos
+    End Function
 
     ''' <summary>
     ''' The texts a grid shows in each row.

@@ -103,6 +103,36 @@ Public Module Servidor
                 Return ListaTickets(p, 0, False)
             Case "reportes/ticketsPagadosGeneral"
                 Return ListaTickets(p, 3, True)
+            Case "users/getAll", "users/getList"
+                Return Lista(Tabla("users").Where(Function(u) CInt(u("users_id")) = CInt(p(2))), "id", "name")
+            Case "users/getUser"
+                Dim usuario = Fila("users", CInt(p(2)))
+                If usuario Is Nothing Then Return ""
+                Return Campos(usuario, "id", "name", "email", "password", "perfil_id", "estatus").ToString()
+            Case "perfil/getAll"
+                ' Only profile 3 may hand out profile 3.
+                Dim propio = CInt(Fila("users", CInt(p(2)))("perfil_id"))
+                Return Lista(Tabla("perfil").Where(Function(x) propio = 3 OrElse CInt(x("id")) <> 3), "id", "nombre")
+            Case "users/save"
+                Return Guardar("users", cuerpo, "success", "name", "email", "password", "perfil_id", "estatus", "users_id")
+            Case "users/update"
+                Return Actualizar("users", cuerpo, "success", "name", "email", "password", "perfil_id", "estatus")
+            Case "users/getLoterias"
+                Return New JArray(Tabla("users_loterias").Where(Function(x) CInt(x("users_id")) = CInt(p(2))).Select(
+                    Function(x) New JObject From {{"id", x("loterias_id")}, {"nombre", Fila("loterias", CInt(x("loterias_id")))("nombre")}, {"users_loterias_id", x("id")}})).ToString()
+            Case "users/asignarLoteria"
+                Return Guardar("users_loterias", cuerpo, "OK", "users_id", "loterias_id")
+            Case "users/removerLoteria"
+                Return Quitar("users_loterias", CInt(p(2)))
+            Case "loterias/getAll"
+                Return Lista(Tabla("loterias"), "id", "nombre", "estatus", "signo", "triple", "tripleta", "polla")
+            Case "loterias/getLoteria"
+                Dim loteria = Fila("loterias", CInt(p(2)))
+                Return If(loteria Is Nothing, "", loteria.ToString())
+            Case "loterias/save"
+                Return Guardar("loterias", cuerpo, "success", "nombre", "estatus", "signo", "triple", "tripleta", "polla")
+            Case "loterias/update"
+                Return Actualizar("loterias", cuerpo, "success", "nombre", "estatus", "signo", "triple", "tripleta", "polla")
         End Select
         Return Nothing
     End Function
@@ -234,6 +264,39 @@ Public Module Servidor
 
     Private Function Lista(filas As IEnumerable(Of JToken), ParamArray nombres As String()) As String
         Return New JArray(filas.Select(Function(f) Campos(f, nombres))).ToString()
+    End Function
+
+    ''' <summary>
+    ''' Adds the posted fields as a new row of a table, with the next id, and answers exito.
+    ''' </summary>
+    Private Function Guardar(nombre As String, cuerpo As String, exito As String, ParamArray claves As String()) As String
+        Dim fila = Campos(JObject.Parse(cuerpo), claves)
+        fila.AddFirst(New JProperty("id", Tabla(nombre).Select(Function(x) CInt(x("id"))).DefaultIfEmpty(0).Max() + 1))
+        Tabla(nombre).Add(fila)
+        Return exito
+    End Function
+
+    ''' <summary>
+    ''' Replaces the posted fields of the row with the posted id, and answers exito.
+    ''' </summary>
+    Private Function Actualizar(nombre As String, cuerpo As String, exito As String, ParamArray claves As String()) As String
+        Dim enviado = JObject.Parse(cuerpo)
+        Dim actual = Fila(nombre, CInt(enviado("id")))
+        If actual Is Nothing Then Return "No existe el registro " & enviado("id").ToString()
+        For Each clave In claves
+            actual(clave) = enviado(clave)
+        Next
+        Return exito
+    End Function
+
+    ''' <summary>
+    ''' Removes the row with that id from a table.
+    ''' </summary>
+    Private Function Quitar(nombre As String, id As Integer) As String
+        Dim actual = Fila(nombre, id)
+        If actual Is Nothing Then Return "No existe el registro " & id
+        actual.Remove()
+        Return "OK"
     End Function
 
     Private Function Tabla(nombre As String) As JArray
