@@ -32,9 +32,11 @@ Public Class AsignarLoteria
                     usuario.name = user("name")
                     listaUsuarios.Add(usuario)
                 Next
-                ComboBox1.DataSource = listaUsuarios
+                ' The members go first, so that binding already hands the first user's id to
+                ' SelectedValueChanged and the grid fills.
                 ComboBox1.DisplayMember = "name"
                 ComboBox1.ValueMember = "id"
+                ComboBox1.DataSource = listaUsuarios
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbCritical, "Mensaje del Sistema")
@@ -56,7 +58,6 @@ Public Class AsignarLoteria
     End Sub
 
     Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
-        ' Binding raises this while SelectedValue is still a whole UsersDB item; those calls are skipped.
         If IsNumeric(ComboBox1.SelectedValue) Then cargarLoterias()
     End Sub
 

@@ -68,9 +68,9 @@ Public Class Sorteos
                     lot.nombre = oj("nombre")
                     listado.Add(lot)
                 Next
-                ComboBox1.DataSource = listado
                 ComboBox1.DisplayMember = "nombre"
                 ComboBox1.ValueMember = "id"
+                ComboBox1.DataSource = listado
                 ' Only profile 3 can change the status box. For others it keeps whatever the
                 ' selected draw loaded.
                 If login.perfil_id <> 3 Then

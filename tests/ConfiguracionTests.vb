@@ -52,6 +52,7 @@ Public Class ConfiguracionTests
                      EnMosaico(Function(c) c.BunifuTileButton4,
                                Sub(f)
                                    Dim a = DirectCast(f, AsignarLoteria)
+                                   Assert.Equal({"Lotto Activo", "Triple Zulia"}, Filas(a.BunifuCustomDataGrid1).Select(Function(r) r(1)))
                                    a.ComboBox1.SelectedValue = 4
                                    Assert.Equal({"Lotto Activo", "La Granjita"}, Filas(a.BunifuCustomDataGrid1).Select(Function(r) r(1)))
                                    a.ComboBox2.SelectedValue = 3

@@ -133,6 +133,62 @@ Public Module Servidor
                 Return Guardar("loterias", cuerpo, "success", "nombre", "estatus", "signo", "triple", "tripleta", "polla")
             Case "loterias/update"
                 Return Actualizar("loterias", cuerpo, "success", "nombre", "estatus", "signo", "triple", "tripleta", "polla")
+            Case "sorteos/getAll"
+                Return Lista(Tabla("sorteos").Where(Function(x) CInt(x("loterias_id")) = CInt(p(2))), "id", "sorteo", "mostrar", "estatus")
+            Case "sorteos/getSorteo"
+                Dim sorteo = Fila("sorteos", CInt(p(2)))
+                Return If(sorteo Is Nothing, "", sorteo.ToString())
+            Case "sorteos/save"
+                Return Guardar("sorteos", cuerpo, "success", "loterias_id", "sorteo", "mostrar", "estatus")
+            Case "sorteos/update"
+                Return Actualizar("sorteos", cuerpo, "success", "loterias_id", "sorteo", "mostrar", "estatus")
+            Case "animalitos/getAll"
+                Dim filas As New JArray
+                For Each a In Tabla("animalitos").Where(Function(x) CInt(x("loterias_id")) = CInt(p(2)))
+                    Dim fila = Campos(a, "id", "numero", "nombre", "color")
+                    fila("monto") = LimiteDe(CInt(p(3)), CInt(a("id")))
+                    filas.Add(fila)
+                Next
+                Return filas.ToString()
+            Case "animalitos/getAnimalito"
+                Dim animal = Fila("animalitos", CInt(p(2)))
+                Return If(animal Is Nothing, "", animal.ToString())
+            Case "animalitos/getAnimalitoGame"
+                Dim animal = Tabla("animalitos").FirstOrDefault(Function(x) CInt(x("loterias_id")) = CInt(p(2)) AndAlso x("numero").ToString() = p(3))
+                Return If(animal Is Nothing, "", animal.ToString())
+            Case "animalitos/save"
+                Return Guardar("animalitos", cuerpo, "success", "loterias_id", "numero", "nombre", "color")
+            Case "animalitos/update"
+                Return Actualizar("animalitos", cuerpo, "success", "loterias_id", "numero", "nombre", "color")
+            Case "animalitos_limite/save"
+                Return Asignar("animalitos_limite", cuerpo, "success", {"users_id", "animalitos_id"}, "monto")
+            Case "animalitos_limite/getLimite"
+                Return LimiteDe(CInt(p(2)), CInt(p(3))).ToString()
+            Case "animalitos/generarNumeros", "animalitos/borrarNumeros"
+                ' Only a triple lottery has generated numbers: 000 to 999.
+                Dim loteria = CInt(p(2))
+                If CInt(Fila("loterias", loteria)("triple")) <> 1 Then Return "La loteria no es de triples"
+                For Each a In Tabla("animalitos").Where(Function(x) CInt(x("loterias_id")) = loteria).ToList()
+                    a.Remove()
+                Next
+                If p(1) = "generarNumeros" Then
+                    For n = 0 To 999
+                        Guardar("animalitos", New JObject From {{"loterias_id", loteria}, {"numero", n.ToString("000")}, {"nombre", n.ToString("000")}, {"color", "3"}}.ToString(), "", "loterias_id", "numero", "nombre", "color")
+                    Next
+                End If
+                Return "success"
+            Case "users/getLimiteGeneral"
+                Dim limite = Tabla("limite_general").FirstOrDefault(Function(x) CInt(x("users_id")) = CInt(p(2)))
+                Return If(limite Is Nothing, "", Campos(limite, "monto").ToString())
+            Case "users/saveLimiteGeneral"
+                Return Asignar("limite_general", cuerpo, "OK", {"users_id"}, "monto")
+            Case "loterias/getLimiteLoteriaGeneral"
+                Return New JArray(Tabla("limite_loterias").Where(Function(x) CInt(x("users_id")) = CInt(p(2))).Select(
+                    Function(x) New JObject From {{"id", x("id")}, {"nombre", Fila("loterias", CInt(x("loterias_id")))("nombre")}, {"monto", x("monto")}, {"monto_tripleta", x("monto_tripleta")}})).ToString()
+            Case "loterias/asignarLimiteLoteria"
+                Return Asignar("limite_loterias", cuerpo, "OK", {"users_id", "loterias_id"}, "monto", "monto_tripleta")
+            Case "loterias/removerLimiteLoteriaGeneral"
+                Return Quitar("limite_loterias", CInt(p(2)))
         End Select
         Return Nothing
     End Function
@@ -284,7 +340,7 @@ Public Module Servidor
         Dim actual = Fila(nombre, CInt(enviado("id")))
         If actual Is Nothing Then Return "No existe el registro " & enviado("id").ToString()
         For Each clave In claves
-            actual(clave) = enviado(clave)
+            actual(clave) = Valor(enviado(clave))
         Next
         Return exito
     End Function
@@ -299,11 +355,41 @@ Public Module Servidor
         Return "OK"
     End Function
 
+    ''' <summary>
+    ''' Stores the posted fields in the row whose key fields hold the posted values, or in a new
+    ''' row when there is none, and answers exito.
+    ''' </summary>
+    Private Function Asignar(nombre As String, cuerpo As String, exito As String, llaves As String(), ParamArray claves As String()) As String
+        Dim enviado = JObject.Parse(cuerpo)
+        Dim actual = Tabla(nombre).FirstOrDefault(Function(x) llaves.All(Function(l) x(l).ToString() = enviado(l).ToString()))
+        If actual Is Nothing Then Return Guardar(nombre, cuerpo, exito, llaves.Concat(claves).ToArray())
+        For Each clave In claves
+            actual(clave) = Valor(enviado(clave))
+        Next
+        Return exito
+    End Function
+
+    ''' <summary>
+    ''' A user's limit for a symbol, 0 when it has none.
+    ''' </summary>
+    Private Function LimiteDe(usuario As Integer, animalito As Integer) As JToken
+        Dim limite = Tabla("animalitos_limite").FirstOrDefault(Function(x) CInt(x("users_id")) = usuario AndAlso CInt(x("animalitos_id")) = animalito)
+        Return If(limite Is Nothing, New JValue(0), limite("monto"))
+    End Function
+
     Private Function Tabla(nombre As String) As JArray
         Return CType(datos(nombre), JArray)
     End Function
 
     Private Function Campos(fila As JToken, ParamArray nombres As String()) As JObject
-        Return New JObject(nombres.Select(Function(n) New JProperty(n, fila(n))))
+        Return New JObject(nombres.Select(Function(n) New JProperty(n, Valor(fila(n)))))
+    End Function
+
+    ''' <summary>
+    ''' A posted whole amount such as 700.0 is kept as 700, as the shipped data holds amounts.
+    ''' </summary>
+    Private Function Valor(dato As JToken) As JToken
+        If dato IsNot Nothing AndAlso dato.Type = JTokenType.Float AndAlso CDec(dato) = Decimal.Truncate(CDec(dato)) Then Return New JValue(CLng(dato))
+        Return dato
     End Function
 End Module
