@@ -35,7 +35,9 @@ Public Class Parametros
                 txtMensaje2.Text = datos("mensaje2").ToString()
                 txtMensaje3.Text = datos("mensaje3").ToString()
             Else
-                ' A Nothing reply leaves the previous booth's values in the fields.
+                ' A Nothing reply means the booth has none: the fields and idParametros are cleared,
+                ' so that Guardar creates them rather than updating the previous booth's.
+                limpiar()
                 MsgBox("Parametros no configurados", 48, "Mensaje del Sistema")
             End If
 
@@ -139,7 +141,7 @@ Public Class Parametros
                 End If
             Else
                 If taquillas.SelectedValue > 0 Then
-                    nuevoParametro.id = taquillas.SelectedValue
+                    nuevoParametro.id = idParametros.Text
                     Dim json = Newtonsoft.Json.JsonConvert.SerializeObject(nuevoParametro)
                     Dim buffer = System.Text.Encoding.UTF8.GetBytes(json)
 

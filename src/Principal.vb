@@ -39,6 +39,10 @@ Public Class Principal
         Configuracion.ShowDialog()
     End Sub
 
+    Private Sub BunifuFlatButton6_Click(sender As Object, e As EventArgs) Handles BunifuFlatButton6.Click
+        Parametros.ShowDialog()
+    End Sub
+
     Private Sub BunifuImageButton6_Click(sender As Object, e As EventArgs) Handles BunifuImageButton6.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub

@@ -189,6 +189,28 @@ Public Module Servidor
                 Return Asignar("limite_loterias", cuerpo, "OK", {"users_id", "loterias_id"}, "monto", "monto_tripleta")
             Case "loterias/removerLimiteLoteriaGeneral"
                 Return Quitar("limite_loterias", CInt(p(2)))
+            Case "tasa/get", "parametros/get"
+                Dim registro = Tabla(p(0)).FirstOrDefault(Function(x) CInt(x("users_id")) = CInt(p(2)))
+                Return If(registro Is Nothing, "", registro.ToString())
+            Case "tasa/save"
+                Return Asignar("tasa", cuerpo, "success", {"users_id"}, "monto")
+            Case "parametros/save"
+                Return Guardar("parametros", cuerpo, "true", "users_id", "comision", "monto_limite", "impresora", "encabezado", "mensaje1", "mensaje2", "mensaje3")
+            Case "parametros/update"
+                Return Actualizar("parametros", cuerpo, "true", "users_id", "comision", "monto_limite", "impresora", "encabezado", "mensaje1", "mensaje2", "mensaje3")
+            Case "premios/getByUsers"
+                Dim premios As New JArray
+                For Each premio In Tabla("premios").Where(Function(x) CInt(x("users_id")) = CInt(p(2)))
+                    Dim copia = CType(premio.DeepClone(), JObject)
+                    copia("nombre") = Fila("loterias", CInt(premio("loterias_id")))("nombre")
+                    premios.Add(copia)
+                Next
+                Return premios.ToString()
+            Case "premios/save"
+                Return Asignar("premios", cuerpo, "success", {"users_id", "loterias_id"}, "monto", "premio_terminal", "monto_terminal", "premio_aproximacion", "monto_aproximacion",
+                               "monto_limite", "numero_especial", "premio_numero_especial", "premio_tripleta")
+            Case "premios/del"
+                Return Quitar("premios", CInt(p(2)))
         End Select
         Return Nothing
     End Function
