@@ -26,6 +26,13 @@ Public Class InicioTests
     End Sub
 
     <Fact>
+    Public Sub CadaImagenQueLasPantallasPidenEstaEnLosRecursos()
+        Dim recursos = GetType(Global.SyvoLia.My.Resources.Resources).GetProperties(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
+        Dim faltan = recursos.Where(Function(r) r.PropertyType Is GetType(Drawing.Bitmap) AndAlso r.GetValue(Nothing) Is Nothing).Select(Function(r) r.Name)
+        Assert.Empty(faltan)
+    End Sub
+
+    <Fact>
     Public Sub PrincipalMuestraLasPantallasYAlCerrarTerminaElPrograma()
         Ejecutar(Sub()
                      Entrar("admin", "admin123")
