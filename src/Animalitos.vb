@@ -28,9 +28,12 @@ Public Class Animalitos
     End Sub
     ''' <summary>
     ''' Handles SelectedValueChanged despite its name, so it also runs when Load assigns the
-    ''' DataSource. Errors from the lottery lookup are swallowed, and the grid is reloaded anyway.
+    ''' DataSource. A symbol loaded from another lottery is let go, so the next save creates one
+    ''' rather than moving it. Errors from the lottery lookup are swallowed, and the grid is
+    ''' reloaded anyway.
     ''' </summary>
     Private Sub ComboBox1_VisibleChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
+        idSelect = 0
         Try
             Cursor.Current = Cursors.WaitCursor
             Dim lot = ApiService.getLoteria(ComboBox1.SelectedValue)
@@ -141,18 +144,22 @@ Public Class Animalitos
                     Dim request = System.Text.Encoding.UTF8.GetBytes(json)
                     Dim result = ApiService.SendRequest("animalitos", request, "application/json", "POST", "save", Nothing)
 
-                    ' The save call returns no id, so the new symbol is looked up by lottery and
-                    ' number to attach the limit.
-                    Dim lim = ApiService.getAnimalitoGame(animalito.loterias_id, animalito.numero)
+                    ' A save that failed leaves the limit alone: the symbol found by that number
+                    ' would be another one.
+                    If result = "success" Then
+                        ' The save call returns no id, so the new symbol is looked up by lottery and
+                        ' number to attach the limit.
+                        Dim lim = ApiService.getAnimalitoGame(animalito.loterias_id, animalito.numero)
 
-                    Dim animalitoLimite As New AnimalitosLimiteDB()
-                    animalitoLimite.users_id = login.idUsuario
-                    animalitoLimite.animalitos_id = lim("id")
-                    animalitoLimite.monto = TextBox3.Text
-                    Dim jsonLimite As String
-                    jsonLimite = JsonConvert.SerializeObject(animalitoLimite)
-                    Dim requestLimite = System.Text.Encoding.UTF8.GetBytes(jsonLimite)
-                    Dim resultL = ApiService.SendRequest("animalitos_limite", requestLimite, "application/json", "POST", "save", Nothing)
+                        Dim animalitoLimite As New AnimalitosLimiteDB()
+                        animalitoLimite.users_id = login.idUsuario
+                        animalitoLimite.animalitos_id = lim("id")
+                        animalitoLimite.monto = TextBox3.Text
+                        Dim jsonLimite As String
+                        jsonLimite = JsonConvert.SerializeObject(animalitoLimite)
+                        Dim requestLimite = System.Text.Encoding.UTF8.GetBytes(jsonLimite)
+                        Dim resultL = ApiService.SendRequest("animalitos_limite", requestLimite, "application/json", "POST", "save", Nothing)
+                    End If
                     If result = "success" Then
                         Limpiar()
                         MsgBox("Registro Actualizado correctamente", MsgBoxStyle.Information, "Mensaje del Sistema")
@@ -172,13 +179,13 @@ Public Class Animalitos
         Try
             Cursor.Current = Cursors.WaitCursor
 
-            Dim colored = ""
             Dim animalitos = ApiService.getAnimalitos(ComboBox1.SelectedValue)
             If Not animalitos Is Nothing Then
                 ' Rows are cleared only when the server answered, so a failed call leaves the
                 ' previous list on screen.
                 BunifuCustomDataGrid1.Rows.Clear()
                 For Each item In animalitos
+                    Dim colored = ""
                     If Not IsDBNull(item("color")) Then
                         ' The text code is compared with numeric cases. 0, 1 and 2 get their
                         ' names, and anything else shows as "Otro".
@@ -216,6 +223,7 @@ Public Class Animalitos
                 TextBox2.Text = animalito("nombre").ToString()
                 ' The limit shown is the one stored for the logged-in user.
                 TextBox3.Text = ApiService.getAnimalitosLimite(login.idUsuario, animalito("id"))
+                ComboBox2.Text = ""
                 If Not IsDBNull(animalito("color")) Then
                     Select Case CStr(animalito("color"))
                         Case 0

@@ -22,6 +22,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -31,7 +32,7 @@ Module ApiService
     End Function
 
     Function userIn(user As String, pass As String)
-        Dim url As String = servidor + "/login/entrar/" + user + "/" + pass
+        Dim url As String = servidor + "/login/entrar/" + System.Uri.EscapeDataString(user) + "/" + System.Uri.EscapeDataString(pass)
         Dim uri = New Uri(url)
         Try
             Request = HttpWebRequest.Create(uri)
@@ -39,6 +40,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -56,6 +58,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -73,6 +76,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -90,6 +94,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -107,6 +112,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -124,6 +130,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -141,6 +148,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -159,6 +167,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -175,6 +184,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -192,6 +202,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -209,6 +220,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -226,6 +238,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -242,6 +255,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -259,6 +273,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim str As Object = readIt
             Return CType(str, Object)
         Catch ex As Exception
@@ -278,6 +293,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -295,6 +311,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -312,6 +329,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -328,6 +346,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -376,6 +395,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Return readIt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -391,6 +411,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Return readIt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -407,6 +428,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -424,6 +446,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -442,6 +465,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -458,6 +482,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -474,6 +499,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -491,6 +517,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -509,6 +536,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -532,6 +560,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -550,6 +579,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Return readIt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -590,6 +620,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -606,6 +637,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -622,6 +654,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -639,6 +672,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -656,6 +690,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -674,6 +709,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -691,6 +727,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -708,6 +745,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -726,6 +764,7 @@ Module ApiService
         Response = Request.GetResponse
         Dim ReadStream As New StreamReader(Response.GetResponseStream)
         Dim readIt As String = ReadStream.ReadToEnd
+        Response.Close()
         Return readIt
 
     End Function
@@ -739,6 +778,7 @@ Module ApiService
         Response = Request.GetResponse
         Dim ReadStream As New StreamReader(Response.GetResponseStream)
         Dim readIt As String = ReadStream.ReadToEnd
+        Response.Close()
         Return readIt
 
     End Function
@@ -752,6 +792,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -770,6 +811,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -787,6 +829,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -803,6 +846,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Return readIt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -819,6 +863,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Return readIt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -881,6 +926,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -898,6 +944,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -916,6 +963,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -934,6 +982,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -951,6 +1000,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -967,6 +1017,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -984,6 +1035,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -1000,6 +1052,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -1017,6 +1070,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -1035,6 +1089,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -1052,6 +1107,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -1069,6 +1125,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -1086,6 +1143,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception
@@ -1104,6 +1162,7 @@ Module ApiService
                 Response = Request.GetResponse
                 Dim ReadStream As New StreamReader(Response.GetResponseStream)
                 Dim readIt As String = ReadStream.ReadToEnd
+                Response.Close()
                 Return readIt
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -1124,6 +1183,7 @@ Module ApiService
                 Response = Request.GetResponse
                 Dim ReadStream As New StreamReader(Response.GetResponseStream)
                 Dim readIt As String = ReadStream.ReadToEnd
+                Response.Close()
                 Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
                 Return jsonResponse
             Catch ex As Exception
@@ -1145,6 +1205,7 @@ Module ApiService
                 Response = Request.GetResponse
                 Dim ReadStream As New StreamReader(Response.GetResponseStream)
                 Dim readIt As String = ReadStream.ReadToEnd
+                Response.Close()
                 Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
                 Return jsonResponse
             Catch ex As Exception
@@ -1166,6 +1227,7 @@ Module ApiService
                 Response = Request.GetResponse
                 Dim ReadStream As New StreamReader(Response.GetResponseStream)
                 Dim readIt As String = ReadStream.ReadToEnd
+                Response.Close()
                 Return readIt
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -1186,6 +1248,7 @@ Module ApiService
                 Response = Request.GetResponse
                 Dim ReadStream As New StreamReader(Response.GetResponseStream)
                 Dim readIt As String = ReadStream.ReadToEnd
+                Response.Close()
                 Return readIt
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -1207,6 +1270,7 @@ Module ApiService
                 Response = Request.GetResponse
                 Dim ReadStream As New StreamReader(Response.GetResponseStream)
                 Dim readIt As String = ReadStream.ReadToEnd
+                Response.Close()
                 Return readIt
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
@@ -1228,6 +1292,7 @@ Module ApiService
                 Response = Request.GetResponse
                 Dim ReadStream As New StreamReader(Response.GetResponseStream)
                 Dim readIt As String = ReadStream.ReadToEnd
+                Response.Close()
                 Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
                 Return jsonResponse
             Catch ex As Exception
@@ -1249,6 +1314,7 @@ Module ApiService
             Response = Request.GetResponse
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
+            Response.Close()
             Dim jsonResponse = (New JavaScriptSerializer).Deserialize(Of Object)(readIt)
             Return jsonResponse
         Catch ex As Exception

@@ -22,8 +22,10 @@ Public Class AsignarPremios
                 ComboBox1.ValueMember = "id"
                 ' The handler is attached only after DataSource, DisplayMember and ValueMember are
                 ' set, so the SelectedValueChanged events raised while binding do not call
-                ' cargarLoterias with a value that is not yet a user id.
+                ' cargarLoterias with a value that is not yet a user id. The user selected while
+                ' binding is loaded here instead.
                 AddHandler ComboBox1.SelectedValueChanged, AddressOf ComboBox1_SelectedValueChanged
+                cargarLoterias(CInt(ComboBox1.SelectedValue))
             End If
             limpiar()
         Catch ex As Exception
@@ -143,7 +145,7 @@ Public Class AsignarPremios
             Dim usuario As Integer = ComboBox1.SelectedValue
             cargarLoterias(usuario)
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbCritical, "Mensaje del Sistema")
         End Try
 
     End Sub

@@ -13,6 +13,7 @@ Public Class Dashboard
         ' Stops live mode so a periodic refresh of today's figures cannot overwrite the range the
         ' user picked.
         Timer1.Stop()
+        act = False
         ' Both dates go out as yyyy-MM-dd, and the same format is used for the live refresh.
         actualizar(BunifuDatepicker1.Value.ToString("yyyy-MM-dd"), BunifuDatepicker2.Value.ToString("yyyy-MM-dd"))
     End Sub
@@ -40,6 +41,7 @@ Public Class Dashboard
         ' refreshes of 5 ticks each. The counter resets so the next start gets a full run again.
         If acumulado >= 120 Then
             Timer1.Stop()
+            act = False
             acumulado = 0
         End If
     End Sub
@@ -134,15 +136,13 @@ Public Class Dashboard
                         Label18.Text = e("totalTicketsD").ToString
                     Next
 
-                    ' Both labels take their colour from the bolívar result only, so a negative
-                    ' dollar total can still show green.
+                    ' Each label takes its colour from the result in its own currency.
                     If descuento_total >= 0 Then
                         Label11.ForeColor = Color.Black
-                        Label16.ForeColor = Color.DarkGreen
                     Else
                         Label11.ForeColor = Color.DarkRed
-                        Label16.ForeColor = Color.DarkRed
                     End If
+                    Label16.ForeColor = If(descuento_totalD >= 0, Color.DarkGreen, Color.DarkRed)
 
                 Else
                     MsgBox(datos("msg"), MsgBoxStyle.Exclamation, "Mensaje del Sistema")

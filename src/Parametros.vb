@@ -42,8 +42,9 @@ Public Class Parametros
             End If
 
         Catch ex As Exception
-            ' Any failure, such as a missing key in the reply, clears the fields and resets
-            ' idParametros through limpiar.
+            ' Any failure, such as a missing key in the reply, is shown, and clears the fields
+            ' and resets idParametros through limpiar.
+            MsgBox(ex.Message, 16, "Mensaje del Sistema")
             limpiar()
         End Try
 
@@ -69,9 +70,9 @@ Public Class Parametros
                     get_users.Add(UserDb)
                 Next
 
-                taquillas.DataSource = get_users
                 taquillas.DisplayMember = "name"
                 taquillas.ValueMember = "id"
+                taquillas.DataSource = get_users
             End If
 
             ' The rate id is kept in idTasa so the save button sends the same id back.

@@ -73,8 +73,8 @@ Public Class Resumen
             BunifuCustomDataGrid2.Rows.Clear()
 
 
-            Dim fechaIni = BunifuDatepicker1.Value.ToString("yyyy-MM-dd")
-            Dim fechaFin = BunifuDatepicker2.Value.ToString("yyyy-MM-dd")
+            Dim fechaIni = fecha_ini
+            Dim fechaFin = fecha_fin
             Dim obj = ApiService.cuadreCajaUser(fechaIni, fechaFin, Principal.user.ToString)
             If obj IsNot Nothing Then
                 If obj("msg") = "" Then 'no hubo error
@@ -132,8 +132,8 @@ Public Class Resumen
                     Label17.Text = "$. " & ventatotal_avD.ToString("N2")
                     Label10.Text = "$. " & pendiente_avD.ToString("N2")
 
-                    Dim fechaIniT = BunifuDatepicker1.Value.ToString("yyyy-MM-dd")
-                    Dim fechaFinT = BunifuDatepicker2.Value.ToString("yyyy-MM-dd")
+                    Dim fechaIniT = fecha_ini
+                    Dim fechaFinT = fecha_fin
                     Dim objT = ApiService.totalTickets(fechaIniT, fechaFinT, Principal.user.ToString)
                     ' Each row overwrites the labels, so if several rows come back, only the last
                     ' one stays on screen.
@@ -146,14 +146,13 @@ Public Class Resumen
                         Label18.Text = Dr("totalTicketsD").ToString
                     Next
 
-                    ' Both net labels are coloured by the sign of the bolívar total alone.
+                    ' Each net label is coloured by the sign of its own currency's total.
                     If ventatotal_av >= 0 Then
                         Label11.ForeColor = Color.Black
-                        Label17.ForeColor = Color.DarkGreen
                     Else
                         Label11.ForeColor = Color.DarkRed
-                        Label17.ForeColor = Color.DarkRed
                     End If
+                    Label17.ForeColor = If(ventatotal_avD >= 0, Color.DarkGreen, Color.DarkRed)
                 Else
                     MsgBox(obj("msg"), MsgBoxStyle.Exclamation, "Mensaje del Sistema")
                 End If

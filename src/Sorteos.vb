@@ -37,16 +37,17 @@ Public Class Sorteos
                 MsgBox("No hubo comunicacion con el servidor, por favor intente de nuevo", vbExclamation, "Mensaje del Sistema")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
         End Try
         Cursor.Current = Cursors.Default
     End Sub
 
     ''' <summary>
     ''' Also runs when Load assigns the lottery list as DataSource, so the grid fills without a
-    ''' manual pick.
+    ''' manual pick. A draw loaded from another lottery is let go, so the next save does not move it.
     ''' </summary>
     Private Sub ComboBox1_VisibleChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
+        idselect = 0
         Recargar()
     End Sub
     Private Sub Sorteos_Load(sender As Object, e As EventArgs) Handles MyBase.Load

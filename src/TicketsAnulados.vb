@@ -51,9 +51,9 @@ Public Class TicketsAnulados
             If Not resultado Is Nothing Then
                 ' An empty msg means success. Any other message is shown as no results.
                 If resultado("msg") = "" Then
+                    Dim aux As String = ""
                     For Each registro As Object In resultado("data")
                         Dim statusDes As String = ""
-                        Dim aux As String = ""
                         If (aux <> registro("id").ToString()) Then
                             ' Status codes 0 to 3 map to labels. Any other code shows as not
                             ' defined.

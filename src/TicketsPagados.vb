@@ -90,9 +90,9 @@ Public Class TicketsPagados
                     Dim contador_premio As Decimal = 0
                     Dim contador_premioD As Decimal = 0
 
+                    Dim validador = ""
                     For Each row In tickets("data")
                         Dim estatus_text = ""
-                        Dim validador = ""
 
                         If validador <> row("id").ToString() Then
                             ' Status codes other than 1, 2 and 3 are shown as "No Definido".
@@ -142,6 +142,7 @@ Public Class TicketsPagados
 
     Private Sub BunifuCustomDataGrid1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles BunifuCustomDataGrid1.CellDoubleClick
         ' Cells(0) is the hidden id column, which DetalleTicket receives as the ticket.
+        If Me.BunifuCustomDataGrid1.CurrentRow Is Nothing Then Exit Sub
         DetalleTicket.ticket = Me.BunifuCustomDataGrid1.CurrentRow.Cells(0).Value
         DetalleTicket.ShowDialog()
     End Sub

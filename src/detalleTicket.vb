@@ -45,6 +45,7 @@ Public Class DetalleTicket
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
         Finally
 
         End Try

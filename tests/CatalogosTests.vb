@@ -22,6 +22,12 @@ Public Class CatalogosTests
                                    s.ComboBox2.Text = "Desactivado"
                                    Assert.Equal({"Sorteo Actualizado correctamente"}, Mensajes(Sub() Clic(s.BunifuImageButton1)))
                                    Assert.Equal({"8", "19:00", "7:00 PM", "Desactivado"}, Filas(s.BunifuCustomDataGrid1)(2))
+                                   ' A draw loaded before another lottery is picked stays in its own.
+                                   DobleClic(s.BunifuCustomDataGrid1, 0)
+                                   s.ComboBox1.SelectedValue = 1
+                                   Assert.Equal({"Sorteo Agregado correctamente"}, Mensajes(Sub() Clic(s.BunifuImageButton1)))
+                                   s.ComboBox1.SelectedValue = 2
+                                   Assert.Equal("4", Filas(s.BunifuCustomDataGrid1)(0)(0))
                                End Sub)
                  End Sub)
     End Sub
@@ -70,6 +76,12 @@ Public Class CatalogosTests
                                    a.TextBox3.Text = "150"
                                    Assert.Equal({"Registro Actualizado correctamente"}, Mensajes(Sub() Clic(a.BunifuImageButton1)))
                                    Assert.Equal({"9", "4", "Alacran", "Negro", "150"}, Filas(a.BunifuCustomDataGrid1).Last())
+                                   ' A symbol loaded before another lottery is picked stays in its own.
+                                   DobleClic(a.BunifuCustomDataGrid1, 0)
+                                   a.ComboBox1.SelectedValue = 2
+                                   Assert.Equal({"Registro Actualizado correctamente"}, Mensajes(Sub() Clic(a.BunifuImageButton1)))
+                                   a.ComboBox1.SelectedValue = 1
+                                   Assert.Equal({"1", "0", "Delfin"}, Filas(a.BunifuCustomDataGrid1)(0).Take(3))
                                End Sub)
                  End Sub)
     End Sub

@@ -26,6 +26,22 @@ Public Class InicioTests
     End Sub
 
     <Fact>
+    Public Sub UnaClaveConBarraYNumeralEntraEntera()
+        Ejecutar(Sub()
+                     Entrar("admin", "admin123")
+                     EnMosaico(Function(c) c.BunifuTileButton3,
+                               Sub(f)
+                                   Dim u = DirectCast(f, Usuarios)
+                                   DobleClic(u.BunifuCustomDataGrid1, 0)
+                                   u.TextBox3.Text = "taq/1#?"
+                                   Assert.Equal({"Usuario Actualizado correctamente"}, Mensajes(Sub() Clic(u.BunifuImageButton1)))
+                               End Sub)
+                     Assert.Empty(Entrar("taquilla1", "taq/1#?"))
+                     Assert.Equal("3", Forms.login.idUsuario)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CadaImagenQueLasPantallasPidenEstaEnLosRecursos()
         Dim recursos = GetType(Global.SyvoLia.My.Resources.Resources).GetProperties(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
         Dim faltan = recursos.Where(Function(r) r.PropertyType Is GetType(Drawing.Bitmap) AndAlso r.GetValue(Nothing) Is Nothing).Select(Function(r) r.Name)

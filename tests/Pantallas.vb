@@ -24,8 +24,6 @@ Friend Module Pantallas
     ''' </summary>
     Public Sub Ejecutar(pasos As Action)
         If ancla Is Nothing Then
-            ' The runner does not read SyvoLia.exe.config: this is the connection limit it sets.
-            Net.ServicePointManager.DefaultConnectionLimit = 1000
             Dim listo As New ManualResetEvent(False)
             Dim hilo As New Thread(Sub()
                                        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")

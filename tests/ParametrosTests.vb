@@ -18,6 +18,7 @@ Public Class ParametrosTests
                      Entrar("admin", "admin123")
                      EnParametros(Sub(p)
                                       Assert.Equal({"taquilla1", "taquilla2", "cerrada"}, p.taquillas.Items.Cast(Of UsersDB)().Select(Function(u) u.name))
+                                      Assert.Equal({"1", "10", "5000", "POS-58", "Agencia Centro"}, Campos(p))
                                       p.taquillas.SelectedValue = 4
                                       Assert.Equal({"2", "12", "3000", "POS-80", "Agencia Norte"}, Campos(p))
                                       p.txtComision.Text = "15"
@@ -95,6 +96,7 @@ Public Class ParametrosTests
                                       Mensajes(Sub() Clic(p.BunifuFlatButton1),
                                                alAbrir:=Sub(f)
                                                             Dim a = DirectCast(f, AsignarPremios)
+                                                            Assert.Equal({"Lotto Activo", "Triple Zulia"}, Filas(a.BunifuCustomDataGrid1).Select(Function(r) r(1)))
                                                             a.ComboBox1.SelectedValue = 4
                                                             Assert.Equal({"Lotto Activo", "La Granjita"}, a.ComboBox2.Items.Cast(Of LoteriasDB)().Select(Function(l) l.nombre))
                                                             Assert.Equal({({"3", "Lotto Activo", "32"}), ({"4", "La Granjita", "30"})}, Filas(a.BunifuCustomDataGrid1).Select(Function(r) r.Take(3).ToArray()))

@@ -58,6 +58,12 @@ Public Class ReportesTests
                      Assert.Equal({"Bs. 610.00", "Bs. 5,400.00", "Bs. 42.60", "Bs. 200.00", "Bs. -5,032.60", "Bs. 3,000.00", "$. 75.00"},
                                   {r.Label1.Text, r.Label2.Text, r.Label3.Text, r.Label6.Text, r.Label11.Text, r.Label12.Text, r.Label10.Text})
                      Assert.Equal({"5", "1", "2", "1", "1", "1"}, {r.Label4.Text, r.Label7.Text, r.Label8.Text, r.Label9.Text, r.Label5.Text, r.Label18.Text})
+                     ' En Vivo refreshes today, which has no tickets, whatever range the pickers hold.
+                     Assert.Equal({"No se encontraron resultados"}, Mensajes(Sub()
+                                                                                Clic(r.BunifuFlatButton2)
+                                                                                Durante(5500)
+                                                                            End Sub))
+                     Assert.Empty(Filas(r.BunifuCustomDataGrid1))
                  End Sub)
     End Sub
 

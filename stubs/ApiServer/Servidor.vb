@@ -40,7 +40,9 @@ Public Module Servidor
             Dim respuesta As String
             Try
                 Dim cuerpo = New StreamReader(ctx.Request.InputStream).ReadToEnd()
-                Dim partes = ctx.Request.Url.AbsolutePath.Trim("/"c).Split("/"c).Select(AddressOf Uri.UnescapeDataString).ToArray()
+                ' Url.AbsolutePath would decode an escaped slash into a path separator: the raw path
+                ' keeps each part whole.
+                Dim partes = ctx.Request.RawUrl.Split("?"c)(0).Trim("/"c).Split("/"c).Select(AddressOf Uri.UnescapeDataString).ToArray()
                 SyncLock cerrojo
                     respuesta = Responder(partes, cuerpo)
                 End SyncLock
