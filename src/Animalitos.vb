@@ -159,8 +159,6 @@ Public Class Animalitos
                         jsonLimite = JsonConvert.SerializeObject(animalitoLimite)
                         Dim requestLimite = System.Text.Encoding.UTF8.GetBytes(jsonLimite)
                         Dim resultL = ApiService.SendRequest("animalitos_limite", requestLimite, "application/json", "POST", "save", Nothing)
-                    End If
-                    If result = "success" Then
                         Limpiar()
                         MsgBox("Registro Actualizado correctamente", MsgBoxStyle.Information, "Mensaje del Sistema")
                         Recargar()
