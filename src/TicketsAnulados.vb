@@ -151,14 +151,7 @@ Public Class TicketsAnulados
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Try
-            Dim fuente As New Font("Courier New", 9)
-            Dim y = e.MarginBounds.Top
-            e.Graphics.DrawString(BunifuCustomLabel3.Text & "  " & BunifuDatepicker1.Value.ToString("dd/MM/yyyy"), fuente, Brushes.Black, e.MarginBounds.Left, y)
-            For Each fila As DataGridViewRow In BunifuCustomDataGrid1.Rows
-                y += 20
-                e.Graphics.DrawString(String.Join("  ", fila.Cells.Cast(Of DataGridViewCell)().Skip(1).Select(Function(c) c.FormattedValue)), fuente, Brushes.Black, e.MarginBounds.Left, y)
-            Next
-            e.Graphics.DrawString(BunifuCustomLabel1.Text & BunifuCustomLabel2.Text & "   " & BunifuCustomLabel5.Text & BunifuCustomLabel4.Text, fuente, Brushes.Black, e.MarginBounds.Left, y + 40)
+            Impresion.DibujarListado(e, BunifuCustomLabel3.Text, BunifuDatepicker1.Value, BunifuCustomDataGrid1, BunifuCustomLabel1.Text & BunifuCustomLabel2.Text & "   " & BunifuCustomLabel5.Text & BunifuCustomLabel4.Text)
         Catch ex As MySqlException
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
             If Conexion.Con.State = ConnectionState.Open Then Conexion.Con.Close()
