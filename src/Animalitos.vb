@@ -48,6 +48,10 @@ Public Class Animalitos
                     BunifuCheckbox1.Checked = False
                     BunifuCustomLabel6.Visible = False
                 End If
+            Else
+                BunifuCheckbox1.Visible = False
+                BunifuCheckbox1.Checked = False
+                BunifuCustomLabel6.Visible = False
             End If
         Catch ex As Exception
         End Try
@@ -280,8 +284,7 @@ Public Class Animalitos
         Try
             If (MsgBox("Esta seguro de borrar los numeros generados automaticamente?", MsgBoxStyle.YesNo, "Mensaje del Sistema") = MsgBoxResult.Yes) Then
                 Cursor.Current = Cursors.WaitCursor
-                ' Acts on every generated number of the selected lottery. Exceptions here are
-                ' swallowed without a message.
+                ' Acts on every generated number of the selected lottery.
                 Dim result = ApiService.generarAutomatico(ComboBox1.SelectedValue, "borrarNumeros")
 
                 If (result = "success") Then
@@ -294,7 +297,8 @@ Public Class Animalitos
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
         End Try
+        Cursor.Current = Cursors.Default
     End Sub
 End Class
