@@ -37,19 +37,13 @@ Public Class Animalitos
         Try
             Cursor.Current = Cursors.WaitCursor
             Dim lot = ApiService.getLoteria(ComboBox1.SelectedValue)
-            If Not lot Is Nothing Then
-                If (lot.Item("triple")) Then
-                    BunifuCheckbox1.Visible = True
-                    BunifuCustomLabel6.Visible = True
-                Else
-                    BunifuCheckbox1.Visible = False
-                    ' Clearing the check when hiding it keeps a non-triple lottery from ever
-                    ' reaching the generate branch of the save button.
-                    BunifuCheckbox1.Checked = False
-                    BunifuCustomLabel6.Visible = False
-                End If
+            If Not lot Is Nothing AndAlso lot.Item("triple") Then
+                BunifuCheckbox1.Visible = True
+                BunifuCustomLabel6.Visible = True
             Else
                 BunifuCheckbox1.Visible = False
+                ' Clearing the check when hiding it keeps a non-triple lottery, or one whose
+                ' lookup failed, from ever reaching the generate branch of the save button.
                 BunifuCheckbox1.Checked = False
                 BunifuCustomLabel6.Visible = False
             End If
