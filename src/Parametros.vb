@@ -38,13 +38,13 @@ Public Class Parametros
                 ' A Nothing reply means the booth has none: the fields and idParametros are cleared,
                 ' so that Guardar creates them rather than updating the previous booth's.
                 limpiar()
-                MsgBox("Parametros no configurados", 48, "Mensaje del Sistema")
+                MsgBox("Parametros no configurados", MsgBoxStyle.Exclamation, "Mensaje del Sistema")
             End If
 
         Catch ex As Exception
             ' Any failure, such as a missing key in the reply, is shown, and clears the fields
             ' and resets idParametros through limpiar.
-            MsgBox(ex.Message, 16, "Mensaje del Sistema")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
             limpiar()
         End Try
 
@@ -81,7 +81,7 @@ Public Class Parametros
             idTasa = Tasa("id")
 
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Mensaje del Sistema")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
             limpiar()
         End Try
 
@@ -129,16 +129,16 @@ Public Class Parametros
 
                     Dim response = ApiService.SendRequest("parametros", buffer, "application/json", "POST", "save", Nothing)
                     If response = "true" Then
-                        MsgBox("Parametros Guardados Correctamente", 64, "Mensaje del Sistema")
+                        MsgBox("Parametros Guardados Correctamente", MsgBoxStyle.Information, "Mensaje del Sistema")
                         ' Reloading refreshes idParametros with the stored record, so later saves
                         ' of this booth take the update path.
                         cargar()
                     Else
-                        MsgBox(response, 16, "Mensaje del Sistema")
+                        MsgBox(response, MsgBoxStyle.Critical, "Mensaje del Sistema")
 
                     End If
                 Else
-                    MsgBox("No ha seleccionado una Taquilla", 16, "Mensaje del Sistema")
+                    MsgBox("No ha seleccionado una Taquilla", MsgBoxStyle.Critical, "Mensaje del Sistema")
                 End If
             Else
                 If taquillas.SelectedValue > 0 Then
@@ -149,19 +149,19 @@ Public Class Parametros
 
                     Dim response = ApiService.SendRequest("parametros", buffer, "application/json", "POST", "update", Nothing)
                     If response = "true" Then
-                        MsgBox("Parametros Actualizados Correctamente", 64, "Mensaje del Sistema")
+                        MsgBox("Parametros Actualizados Correctamente", MsgBoxStyle.Information, "Mensaje del Sistema")
                         cargar()
                     Else
-                        MsgBox(response, 16, "Mensaje del Sistema")
+                        MsgBox(response, MsgBoxStyle.Critical, "Mensaje del Sistema")
 
                     End If
                 Else
-                    MsgBox("No ha seleccionado una Taquilla", 16, "Mensaje del Sistema")
+                    MsgBox("No ha seleccionado una Taquilla", MsgBoxStyle.Critical, "Mensaje del Sistema")
                 End If
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Mensaje del Sistema")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
         End Try
     End Sub
 
@@ -170,7 +170,7 @@ Public Class Parametros
         If login.perfil_id = 1 Then
             AsignarPremios.ShowDialog()
         Else
-            MsgBox("Permiso Denegado", 48, "Mensaja del sistema")
+            MsgBox("Permiso Denegado", MsgBoxStyle.Exclamation, "Mensaja del sistema")
         End If
 
     End Sub
@@ -193,13 +193,13 @@ Public Class Parametros
             ' The tasa endpoint reports success with the body "success", while parametros replies
             ' "true". Any other body is shown as the error text.
             If response = "success" Then
-                MsgBox("tasa Actualizada correctamente", 64, "Mensaje del Sistema")
+                MsgBox("tasa Actualizada correctamente", MsgBoxStyle.Information, "Mensaje del Sistema")
             Else
-                MsgBox(response, 16, "Mensaje del Sistema")
+                MsgBox(response, MsgBoxStyle.Critical, "Mensaje del Sistema")
             End If
 
         Catch ex As Exception
-            MsgBox("Error" + ex.Message, 16, "Mensahe del Sistema")
+            MsgBox("Error" + ex.Message, MsgBoxStyle.Critical, "Mensahe del Sistema")
         End Try
     End Sub
 End Class

@@ -27,11 +27,11 @@ Public Class TicketsPagados
                     ListSorteos.DisplayMember = "mostrar"
                     ListSorteos.ValueMember = "id"
                 Else
-                    MsgBox("No hubo comunicacion con el servidor, por favor intente de nuevo", 48 + 0 + 0, "Mensaje del Sistema")
+                    MsgBox("No hubo comunicacion con el servidor, por favor intente de nuevo", MsgBoxStyle.Exclamation, "Mensaje del Sistema")
                 End If
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, 16 + 0 + 0, "Mensaje del Sistema")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
         End Try
         ' This sits outside the Try so the cursor is reset even after an error has been shown.
         Cursor.Current = Cursors.Default
@@ -68,7 +68,7 @@ Public Class TicketsPagados
             End If
             Me.BunifuDatepicker1.Value = Now()
         Catch ex As Exception
-            MsgBox(ex.Message, 16 + 0 + 0, "Mensaje del Sistema")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
         End Try
         Cursor.Current = Cursors.Default
     End Sub
@@ -122,17 +122,17 @@ Public Class TicketsPagados
                     Me.BunifuCustomLabel2.Text = contador_premio.ToString("N2")
                     Me.BunifuCustomLabel4.Text = contador_premioD.ToString("N2")
                 Else
-                    MsgBox("No se encontraron resultados", 48 + 0 + 0, "Mensaje del Sistema")
+                    MsgBox("No se encontraron resultados", MsgBoxStyle.Exclamation, "Mensaje del Sistema")
                     Me.BunifuCustomLabel2.Text = "0"
                     Me.BunifuCustomLabel4.Text = "0"
                 End If
             Else
-                MsgBox("No se encontraron resultados", 48 + 0 + 0, "Mensaje del Sistema")
+                MsgBox("No se encontraron resultados", MsgBoxStyle.Exclamation, "Mensaje del Sistema")
                 Me.BunifuCustomLabel2.Text = "0"
                 Me.BunifuCustomLabel4.Text = "0"
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, 16 + 0 + 0, "Mensaje del Sistema")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
             Me.BunifuCustomLabel2.Text = "0"
             Me.BunifuCustomLabel4.Text = "0"
         End Try
@@ -151,7 +151,7 @@ Public Class TicketsPagados
         Try
             Impresion.DibujarListado(e, BunifuCustomLabel3.Text, BunifuDatepicker1.Value, BunifuCustomDataGrid1, BunifuCustomLabel1.Text & BunifuCustomLabel2.Text & "   " & BunifuCustomLabel5.Text & BunifuCustomLabel4.Text)
         Catch ex As MySql.Data.MySqlClient.MySqlException
-            MsgBox(ex.Message, 16 + 0 + 0, "Mensaje del Sistema")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
             If Conexion.Con.State = ConnectionState.Open Then
                 Conexion.Con.Close()
             End If
