@@ -27,12 +27,11 @@ Public Class Animalitos
         ComboBox2.Text = ""
     End Sub
     ''' <summary>
-    ''' Handles SelectedValueChanged despite its name, so it also runs when Load assigns the
-    ''' DataSource. A symbol loaded from another lottery is let go, so the next save creates one
-    ''' rather than moving it. Errors from the lottery lookup are swallowed, and the grid is
-    ''' reloaded anyway.
+    ''' Also runs when Load assigns the DataSource. A symbol loaded from another lottery is let
+    ''' go, so the next save creates one rather than moving it. Errors from the lottery lookup are
+    ''' swallowed, and the grid is reloaded anyway.
     ''' </summary>
-    Private Sub ComboBox1_VisibleChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
+    Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
         idSelect = 0
         Try
             Cursor.Current = Cursors.WaitCursor
@@ -208,9 +207,9 @@ Public Class Animalitos
         End Try
     End Sub
     ''' <summary>
-    ''' Handles CellDoubleClick. It sets idSelect, so the next save updates this symbol.
+    ''' Sets idSelect, so the next save updates this symbol.
     ''' </summary>
-    Private Sub BunifuCustomDataGrid1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles BunifuCustomDataGrid1.CellDoubleClick
+    Private Sub BunifuCustomDataGrid1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles BunifuCustomDataGrid1.CellDoubleClick
         Try
             idSelect = BunifuCustomDataGrid1.CurrentRow.Cells(0).Value
             Dim animalito = ApiService.getAnimalito(idSelect)

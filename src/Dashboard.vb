@@ -2,7 +2,7 @@ Public Class Dashboard
     Dim seg As Integer = 0
     Dim acumulado As Decimal = 0
     Dim sw As Boolean = False
-    Private Sub Resumen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Dashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         BunifuDatepicker1.Value = Now.Date
         BunifuDatepicker2.Value = Now.Date

@@ -17,7 +17,7 @@ Public Class Parametros
     Private Sub BunifuFlatButton1_Click_1(sender As Object, e As EventArgs)
         Configuracion.ShowDialog()
     End Sub
-    Private Sub BunifuDropdown1_onItemSelected(sender As Object, e As EventArgs) Handles taquillas.SelectedIndexChanged
+    Private Sub taquillas_SelectedIndexChanged(sender As Object, e As EventArgs) Handles taquillas.SelectedIndexChanged
         cargar()
     End Sub
 

@@ -46,7 +46,7 @@ Public Class Sorteos
     ''' Also runs when Load assigns the lottery list as DataSource, so the grid fills without a
     ''' manual pick. A draw loaded from another lottery is let go, so the next save does not move it.
     ''' </summary>
-    Private Sub ComboBox1_VisibleChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
+    Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
         idselect = 0
         Recargar()
     End Sub
@@ -164,7 +164,7 @@ Public Class Sorteos
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub BunifuCustomDataGrid1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles BunifuCustomDataGrid1.CellDoubleClick
+    Private Sub BunifuCustomDataGrid1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles BunifuCustomDataGrid1.CellDoubleClick
         Try
             idselect = BunifuCustomDataGrid1.CurrentRow.Cells(0).Value
             Cursor.Current = Cursors.WaitCursor

@@ -100,7 +100,7 @@ Public Class TicketsAnulados
 
     End Sub
 
-    Private Sub loterias_onItemSelected(sender As Object, e As EventArgs) Handles ListLoterias.SelectedIndexChanged
+    Private Sub ListLoterias_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListLoterias.SelectedIndexChanged
         Try
             Cursor.Current = Cursors.WaitCursor
             ' The designer binds DataSource before ValueMember, so SelectedIndexChanged can fire

@@ -2,7 +2,7 @@ Public Class TicketsPagados
     Private Sub BunifuImageButton2_Click(sender As Object, e As EventArgs) Handles BunifuImageButton2.Click
         Me.Close()
     End Sub
-    Private Sub loterias_onItemSelected(sender As Object, e As EventArgs) Handles ListLoterias.SelectedIndexChanged
+    Private Sub ListLoterias_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListLoterias.SelectedIndexChanged
         Try
             Cursor.Current = Cursors.WaitCursor
             ' Setting DataSource before ValueMember briefly makes SelectedValue the list item
@@ -37,7 +37,7 @@ Public Class TicketsPagados
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub TicketsPendientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub TicketsPagados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Cursor.Current = Cursors.WaitCursor
             Dim loterias = Nothing
