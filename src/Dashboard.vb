@@ -47,21 +47,10 @@ Public Class Dashboard
     End Sub
 
     Sub actualizar(fecha_ini As String, fecha_fin As String)
-        Dim temp As New DataSet
-        Dim temp2 As New DataSet
-        Dim temp3 As New DataSet
-        Dim temp4 As New DataSet
-        Dim temp5 As New DataSet
-        Dim temp6 As New DataSet
-        Dim temp7 As New DataSet
-        Dim temp8 As New DataSet
-        Dim temp9 As New DataSet
-        Dim temp10 As New DataSet
-        Dim temp11 As New DataSet
-        Dim venta, premio, comision, anulado, descuento, ventas_totales, resultados_banca, pendientes As Decimal
-        Dim ventas_total, premio_total, comision_total, anulado_total, descuento_total, ventas_totalD, resultados_bancaD, pendientesD As Decimal
+        Dim venta, premio, comision, anulado, ventas_totales, pendientes As Decimal
+        Dim ventas_total, premio_total, comision_total, anulado_total, resultados_banca, ventas_totalD, resultados_bancaD, pendientesD As Decimal
         Dim ventaD, premioD, comisionD, anuladoD, ventas_totalesD As Decimal
-        Dim pendientes_total, comision_totalD, anulado_totalD, premio_totalD, pendientes_totalD, descuento_totalD As Decimal
+        Dim pendientes_total, comision_totalD, anulado_totalD, premio_totalD, pendientes_totalD As Decimal
         Try
             ' The grids are cleared before the request. A null response leaves them empty while
             ' the cards keep their previous values.
@@ -100,14 +89,13 @@ Public Class Dashboard
                         anulado_total = anulado_total + anulado
                         premio_total = premio_total + premio
                         pendientes_total = pendientes_total + pendientes
-                        ' The house-result total feeds Label11 and Label16, not a discount.
-                        descuento_total = descuento_total + ventas_totales
+                        resultados_banca = resultados_banca + ventas_totales
                         ventas_totalD = ventas_totalD + ventaD
                         comision_totalD = comision_totalD + comisionD
                         anulado_totalD = anulado_totalD + anuladoD
                         premio_totalD = premio_totalD + premioD
                         pendientes_totalD = pendientes_totalD + pendientesD
-                        descuento_totalD = descuento_totalD + ventas_totalesD
+                        resultados_bancaD = resultados_bancaD + ventas_totalesD
 
 
                     Next
@@ -115,14 +103,14 @@ Public Class Dashboard
                     Label2.Text = "Bs. " + premio_total.ToString("N2")
                     Label3.Text = "Bs. " + comision_total.ToString("N2")
                     Label6.Text = "Bs. " + anulado_total.ToString("N2")
-                    Label11.Text = "Bs. " + descuento_total.ToString("N2")
+                    Label11.Text = "Bs. " + resultados_banca.ToString("N2")
                     Label12.Text = "Bs. " + pendientes_total.ToString("N2")
 
                     Label5.Text = "$. " + ventas_totalD.ToString("N2")
                     Label13.Text = "$. " + premio_totalD.ToString("N2")
                     Label14.Text = "$. " + comision_totalD.ToString("N2")
                     Label15.Text = "$. " + anulado_totalD.ToString("N2")
-                    Label16.Text = "$. " + descuento_totalD.ToString("N2")
+                    Label16.Text = "$. " + resultados_bancaD.ToString("N2")
                     Label17.Text = "$. " + pendientes_totalD.ToString("N2")
 
                     Dim totalTicket = ApiService.totalTicketsGeneral(fecha_ini, fecha_fin, login.idUsuario)
@@ -137,12 +125,12 @@ Public Class Dashboard
                     Next
 
                     ' Each label takes its colour from the result in its own currency.
-                    If descuento_total >= 0 Then
+                    If resultados_banca >= 0 Then
                         Label11.ForeColor = Color.Black
                     Else
                         Label11.ForeColor = Color.DarkRed
                     End If
-                    Label16.ForeColor = If(descuento_totalD >= 0, Color.DarkGreen, Color.DarkRed)
+                    Label16.ForeColor = If(resultados_bancaD >= 0, Color.DarkGreen, Color.DarkRed)
 
                 Else
                     MsgBox(datos("msg"), MsgBoxStyle.Exclamation, "Mensaje del Sistema")

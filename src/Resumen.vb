@@ -51,18 +51,18 @@ Public Class Resumen
             Dim pendiente As Decimal
             Dim pendienteD As Decimal
 
-            Dim comision_av As Decimal = 0
-            Dim premio_av As Decimal = 0
             Dim venta_av As Decimal = 0
+            Dim comision_av As Decimal = 0
             Dim anulado_av As Decimal = 0
+            Dim premio_av As Decimal = 0
             Dim ventatotal_av As Decimal = 0
 
             Dim pendiente_av As Decimal = 0
 
-            Dim comision_avD As Decimal = 0
-            Dim premio_avD As Decimal = 0
             Dim venta_avD As Decimal = 0
+            Dim comision_avD As Decimal = 0
             Dim anulado_avD As Decimal = 0
+            Dim premio_avD As Decimal = 0
             Dim ventatotal_avD As Decimal = 0
 
             Dim pendiente_avD As Decimal = 0
@@ -73,9 +73,7 @@ Public Class Resumen
             BunifuCustomDataGrid2.Rows.Clear()
 
 
-            Dim fechaIni = fecha_ini
-            Dim fechaFin = fecha_fin
-            Dim obj = ApiService.cuadreCajaUser(fechaIni, fechaFin, Principal.user.ToString)
+            Dim obj = ApiService.cuadreCajaUser(fecha_ini, fecha_fin, Principal.user.ToString)
             If obj IsNot Nothing Then
                 If obj("msg") = "" Then 'no hubo error
                     For Each Dr As Object In obj("data")
@@ -98,43 +96,36 @@ Public Class Resumen
                         BunifuCustomDataGrid1.Rows.Add(Dr("loteria"), venta.ToString("N2"), premio.ToString("N2"), anulado.ToString("N2"), comision.ToString("N2"), ventatotal.ToString("N2"))
                         BunifuCustomDataGrid2.Rows.Add(Dr("loteria"), ventaD.ToString("N2"), premioD.ToString("N2"), anuladoD.ToString("N2"), comisionD.ToString("N2"), ventatotalD.ToString("N2"))
 
-                        ' Each accumulator feeds the card it is printed on, not the one its name
-                        ' suggests. comision_av sums venta for Label1 (Total Ventas), premio_av
-                        ' sums comision for Label3, venta_av sums anulado for Label6, and
-                        ' anulado_av sums premio for Label2. The D variables follow the same
-                        ' pattern.
-                        comision_av += venta
-                        premio_av += comision
-                        venta_av += anulado
-                        anulado_av += premio
+                        venta_av += venta
+                        comision_av += comision
+                        anulado_av += anulado
+                        premio_av += premio
                         pendiente_av += pendiente
 
                         ventatotal_av += ventatotal
 
-                        comision_avD += ventaD
-                        premio_avD += comisionD
-                        venta_avD += anuladoD
-                        anulado_avD += premioD
+                        venta_avD += ventaD
+                        comision_avD += comisionD
+                        anulado_avD += anuladoD
+                        premio_avD += premioD
                         pendiente_avD += pendienteD
 
                         ventatotal_avD += ventatotalD
                     Next
-                    Label1.Text = "Bs. " & comision_av.ToString("N2")
-                    Label2.Text = "Bs. " & anulado_av.ToString("N2")
-                    Label3.Text = "Bs. " & premio_av.ToString("N2")
-                    Label6.Text = "Bs. " & venta_av.ToString("N2")
+                    Label1.Text = "Bs. " & venta_av.ToString("N2")
+                    Label2.Text = "Bs. " & premio_av.ToString("N2")
+                    Label3.Text = "Bs. " & comision_av.ToString("N2")
+                    Label6.Text = "Bs. " & anulado_av.ToString("N2")
                     Label11.Text = "Bs. " & ventatotal_av.ToString("N2")
                     Label12.Text = "Bs. " & pendiente_av.ToString("N2")
-                    Label13.Text = "$. " & comision_avD.ToString("N2")
-                    Label14.Text = "$. " & anulado_avD.ToString("N2")
-                    Label15.Text = "$. " & premio_avD.ToString("N2")
-                    Label16.Text = "$. " & venta_avD.ToString("N2")
+                    Label13.Text = "$. " & venta_avD.ToString("N2")
+                    Label14.Text = "$. " & premio_avD.ToString("N2")
+                    Label15.Text = "$. " & comision_avD.ToString("N2")
+                    Label16.Text = "$. " & anulado_avD.ToString("N2")
                     Label17.Text = "$. " & ventatotal_avD.ToString("N2")
                     Label10.Text = "$. " & pendiente_avD.ToString("N2")
 
-                    Dim fechaIniT = fecha_ini
-                    Dim fechaFinT = fecha_fin
-                    Dim objT = ApiService.totalTickets(fechaIniT, fechaFinT, Principal.user.ToString)
+                    Dim objT = ApiService.totalTickets(fecha_ini, fecha_fin, Principal.user.ToString)
                     ' Each row overwrites the labels, so if several rows come back, only the last
                     ' one stays on screen.
                     For Each Dr As Object In objT
