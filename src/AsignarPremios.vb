@@ -41,14 +41,14 @@ Public Class AsignarPremios
             Dim list = ApiService.getLoteriasByUser(selectedUser)
             ComboBox2.Text = ""
             If (list IsNot Nothing) Then
-                Dim listaSorteos As New List(Of LoteriasDB)()
-                For Each sorteo In list
+                Dim listaLoterias As New List(Of LoteriasDB)()
+                For Each item In list
                     Dim loteria As New LoteriasDB()
-                    loteria.id = sorteo("id")
-                    loteria.nombre = sorteo("nombre")
-                    listaSorteos.Add(loteria)
+                    loteria.id = item("id")
+                    loteria.nombre = item("nombre")
+                    listaLoterias.Add(loteria)
                 Next
-                ComboBox2.DataSource = listaSorteos
+                ComboBox2.DataSource = listaLoterias
                 ComboBox2.DisplayMember = "nombre"
                 ComboBox2.ValueMember = "id"
             End If

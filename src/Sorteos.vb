@@ -137,13 +137,13 @@ Public Class Sorteos
                     End If
                 Else
                     If login.perfil_id = 3 Then
-                        Dim Sorteos As New SorteosDB
-                        Sorteos.sorteo = TextBox1.Text
-                        Sorteos.mostrar = TextBox2.Text
-                        Sorteos.loterias_id = ComboBox1.SelectedValue
-                        Sorteos.estatus = _estatus
-                        Sorteos.created_at = Now.ToString("yyyy-MM-dd HH:mm:ss")
-                        Dim myContent = JsonConvert.SerializeObject(Sorteos)
+                        Dim nuevoSorteo As New SorteosDB
+                        nuevoSorteo.sorteo = TextBox1.Text
+                        nuevoSorteo.mostrar = TextBox2.Text
+                        nuevoSorteo.loterias_id = ComboBox1.SelectedValue
+                        nuevoSorteo.estatus = _estatus
+                        nuevoSorteo.created_at = Now.ToString("yyyy-MM-dd HH:mm:ss")
+                        Dim myContent = JsonConvert.SerializeObject(nuevoSorteo)
                         Dim buffer = System.Text.Encoding.UTF8.GetBytes(myContent)
                         response = ApiService.SendRequest("sorteos", buffer, "application/json", "POST", "save", Nothing)
                         If response = "success" Then
@@ -168,11 +168,11 @@ Public Class Sorteos
         Try
             idselect = BunifuCustomDataGrid1.CurrentRow.Cells(0).Value
             Cursor.Current = Cursors.WaitCursor
-            Dim UserData = ApiService.getSorteo(idselect)
-            TextBox1.Text = UserData("sorteo")
-            TextBox2.Text = UserData("mostrar")
-            sorteoSeleccionado = UserData("mostrar")
-            If UserData("estatus").ToString = "1" Then
+            Dim sorteo = ApiService.getSorteo(idselect)
+            TextBox1.Text = sorteo("sorteo")
+            TextBox2.Text = sorteo("mostrar")
+            sorteoSeleccionado = sorteo("mostrar")
+            If sorteo("estatus").ToString = "1" Then
                 ComboBox2.Text = "Activado"
             Else
                 ComboBox2.Text = "Desactivado"
