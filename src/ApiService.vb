@@ -274,8 +274,7 @@ Module ApiService
             Dim ReadStream As New StreamReader(Response.GetResponseStream)
             Dim readIt As String = ReadStream.ReadToEnd
             Response.Close()
-            Dim str As Object = readIt
-            Return CType(str, Object)
+            Return readIt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
 

@@ -4,8 +4,7 @@ Public Class TicketsAnulados
     Private Sub TicketsAnulados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Cursor.Current = Cursors.WaitCursor
-            Dim resultado
-            resultado = Nothing
+            Dim resultado = Nothing
             ' Profile 3 gets every active lottery. Any other profile gets only the lotteries tied
             ' to its user id.
             If login.perfil_id = 3 Then
@@ -46,8 +45,7 @@ Public Class TicketsAnulados
             ' The grid is cleared before the request, so a failed or empty search leaves no stale
             ' rows.
             BunifuCustomDataGrid1.Rows.Clear()
-            Dim resultado
-            resultado = ApiService.rptTicketsAnulados(ListLoterias.SelectedValue, ListSorteos.SelectedValue, BunifuDatepicker1.Value.ToString("yyyy-MM-dd"))
+            Dim resultado = ApiService.rptTicketsAnulados(ListLoterias.SelectedValue, ListSorteos.SelectedValue, BunifuDatepicker1.Value.ToString("yyyy-MM-dd"))
             If Not resultado Is Nothing Then
                 ' An empty msg means success. Any other message is shown as no results.
                 If resultado("msg") = "" Then
@@ -107,8 +105,7 @@ Public Class TicketsAnulados
             ' while SelectedValue is still a whole SorteosDB or LoteriasDB item. This check skips
             ' those calls.
             If IsNumeric(ListLoterias.SelectedValue) Then
-                Dim resultado
-                resultado = ApiService.getSorteosActivos(ListLoterias.SelectedValue)
+                Dim resultado = ApiService.getSorteosActivos(ListLoterias.SelectedValue)
                 If Not resultado Is Nothing Then
                     Dim sorteos As New List(Of SorteosDB)
                     Dim sorteo As New SorteosDB
