@@ -19,20 +19,19 @@ Public Class ParametrosGenerales
 
         Try
             Cursor.Current = Cursors.WaitCursor
-            Dim Api = Nothing
-            Api = ApiService.getLoteriasActivasByUser(login.idUsuario)
+            Dim Api = ApiService.getLoteriasActivasByUser(login.idUsuario)
 
-            Dim listadata = New List(Of LoteriasDB)()
+            Dim listaLoterias = New List(Of LoteriasDB)()
             For Each iterar In Api
-                Dim x = New LoteriasDB()
-                x.id = iterar("id")
-                x.nombre = iterar("nombre")
-                listadata.Add(x)
+                Dim loteria = New LoteriasDB()
+                loteria.id = iterar("id")
+                loteria.nombre = iterar("nombre")
+                listaLoterias.Add(loteria)
             Next
 
             ' The combo is filled before cargarLoterias runs, because cargarLoterias needs a
             ' numeric SelectedValue.
-            ComboBox2.DataSource = listadata
+            ComboBox2.DataSource = listaLoterias
             ComboBox2.DisplayMember = "nombre"
             ' SelectedValue returns the lottery id, which is sent as loterias_id when a limit is
             ' saved.
@@ -53,8 +52,7 @@ Public Class ParametrosGenerales
 
     Private Sub actualizarLimiteGeneral()
 
-        Dim Api = Nothing
-        Api = ApiService.getLimiteGeneral(login.idUsuario)
+        Dim Api = ApiService.getLimiteGeneral(login.idUsuario)
 
         ' With no response, the general limit shows 0.00.
         If Api IsNot Nothing Then
