@@ -267,8 +267,8 @@ Public Class Animalitos
                 TextBox1.ReadOnly = True
                 TextBox2.ReadOnly = True
             End If
-        Catch df As Exception
-            MsgBox(df.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mensaje del Sistema")
         End Try
         Cursor.Current = Cursors.Default
     End Sub

@@ -115,13 +115,13 @@ Public Class Dashboard
 
                     Dim totalTicket = ApiService.totalTicketsGeneral(fecha_ini, fecha_fin, login.idUsuario)
                     ' Each element overwrites the labels, so only the last one stays on screen.
-                    For Each e In totalTicket
-                        Label4.Text = e("totalTickets").ToString
-                        Label7.Text = e("totalAnulados").ToString
-                        Label8.Text = e("totalGanadores").ToString
-                        Label9.Text = e("totalPagados").ToString
-                        Label10.Text = e("totalPendientes").ToString
-                        Label18.Text = e("totalTicketsD").ToString
+                    For Each fila In totalTicket
+                        Label4.Text = fila("totalTickets").ToString
+                        Label7.Text = fila("totalAnulados").ToString
+                        Label8.Text = fila("totalGanadores").ToString
+                        Label9.Text = fila("totalPagados").ToString
+                        Label10.Text = fila("totalPendientes").ToString
+                        Label18.Text = fila("totalTicketsD").ToString
                     Next
 
                     ' Each label takes its colour from the result in its own currency.

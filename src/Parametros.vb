@@ -62,17 +62,17 @@ Public Class Parametros
         Try
             Dim allUsuarios = ApiService.listUsuarios(login.idUsuario)
             If allUsuarios IsNot Nothing Then
-                Dim get_users As New List(Of UsersDB)
+                Dim listaUsuarios As New List(Of UsersDB)
                 For Each user In allUsuarios
-                    Dim UserDb = New UsersDB()
-                    UserDb.id = CType(user("id"), Integer)
-                    UserDb.name = user("name")
-                    get_users.Add(UserDb)
+                    Dim usuario = New UsersDB()
+                    usuario.id = CType(user("id"), Integer)
+                    usuario.name = user("name")
+                    listaUsuarios.Add(usuario)
                 Next
 
                 taquillas.DisplayMember = "name"
                 taquillas.ValueMember = "id"
-                taquillas.DataSource = get_users
+                taquillas.DataSource = listaUsuarios
             End If
 
             ' The rate id is kept in idTasa so the save button sends the same id back.
